@@ -5,13 +5,13 @@ Partial Public Class Form10
     ''' Path of the text file that mirrors ListView1. Each handler that changes a row's status
     ''' rewrites the whole file, one '#'-separated line per row.
     ''' </summary>
-    Dim testfile As String
+    Dim testfile As String = IO.Path.Combine(Application.StartupPath, "testfile.txt")
     ''' <summary>
     ''' Path of the history file that mirrors ListView2. It is rewritten in full after each new
     ''' history row, because a StreamWriter opened with only a path overwrites the file and does not
     ''' append.
     ''' </summary>
-    Dim testfile1 As String
+    Dim testfile1 As String = IO.Path.Combine(Application.StartupPath, "testfile1.txt")
 
     ''' <summary>
     ''' TextBox1 is used as the full folder path and TextBox2 as the new name given to ren. TextBox3
@@ -375,7 +375,7 @@ Partial Public Class Form10
     ''' Another Advance lock with the same rename and attrib steps. It saves history before the
     ''' status list and writes five '#'-separated fields per line.
     ''' </summary>
-    Private Sub LockToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LockToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LockToolStripMenuItem2.Click
         On Error Resume Next
 
 
@@ -422,7 +422,7 @@ Partial Public Class Form10
     ''' Advance unlock. It clears the attributes, waits, renames the folder back, then saves history
     ''' before the status list, writing five fields per line.
     ''' </summary>
-    Private Sub UnlockToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UnlockToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnlockToolStripMenuItem1.Click
         Dim Extension As String
         Extension = ".{2559a1f2-21d7-11d4-bdaf-00c04f60b9f0}"
         Shell("cmd /cattrib -s -h " & QuoteArg(TextBox1.Text & ".{2559a1f2-21d7-11d4-bdaf-00c04f60b9f0}") & " /S /D", AppWinStyle.NormalFocus)

@@ -17,7 +17,7 @@ Partial Public Class Form10
     ''' under regkey and then restart Explorer, and most handlers expect a selected ListView1 row
     ''' whose values ListView1_Click1 has already copied into the inputs.
     ''' </summary>
-    Private Sub LockToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LockToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LockToolStripMenuItem3.Click
         ' With On Error Resume Next, any statement that throws is skipped and execution carries on
         ' at the next one, so the later steps still run after an earlier one fails.
         On Error Resume Next
@@ -66,7 +66,7 @@ Partial Public Class Form10
     ''' Reverses LockToolStripMenuItem3_Click for the path in TextBox1, then updates the status,
     ''' list file and log in the same way the lock does.
     ''' </summary>
-    Private Sub UnlockToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UnlockToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnlockToolStripMenuItem2.Click
         On Error Resume Next
         Dim objSecurity As FileSystemSecurity = File.GetAccessControl(TextBox1.Text)
         ' RemoveAccessRule only takes out an entry that matches this rule, so the user, the rights
@@ -102,11 +102,11 @@ Partial Public Class Form10
     ''' Opens Form2 and dims this form to half opacity while it is shown, as the other form-opening
     ''' handlers below also do.
     ''' </summary>
-    Private Sub LockToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub LockToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles LockToolStripMenuItem4.Click
         Form2.Show()
         Me.Opacity = 0.5
     End Sub
-    Private Sub UnlockToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub UnlockToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles UnlockToolStripMenuItem3.Click
         form3.Show()
         Me.Opacity = 0.5
     End Sub
@@ -115,7 +115,7 @@ Partial Public Class Form10
     ''' Removes every selected row from ListView1 and rewrites testfile from the rows that are left.
     ''' The activity log is not touched, and ListView1_KeyDown does the same on the Delete key.
     ''' </summary>
-    Private Sub DeleteToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub DeleteToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles DeleteToolStripMenuItem1.Click
         On Error Resume Next
         Dim item2 As ListViewItem
         For Each item2 In ListView1.SelectedItems
@@ -137,7 +137,7 @@ Partial Public Class Form10
     ''' Hides the drive chosen in ComboBox1 through the NoViewOnDrive policy value, but refuses the
     ''' drive that holds the system directory.
     ''' </summary>
-    Private Sub LockToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LockToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LockToolStripMenuItem5.Click
         ' GetPathRoot gives the drive root, so C:\Windows\system32 gives C:\. That root is
         ' compared as plain text with ComboBox1.Text, so the combo entry must use the same root
         ' form that GetLogicalDrives returns.
@@ -201,7 +201,7 @@ Partial Public Class Form10
     ''' Shows the drives again by deleting NoViewOnDrive outright, so every drive hidden by that
     ''' value comes back, not just the selected one.
     ''' </summary>
-    Private Sub UnlockToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UnlockToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnlockToolStripMenuItem4.Click
         regkey = Registry.CurrentUser.OpenSubKey(Regpath, True)
         ' Taken when the key holds at least one value. With none, the message below reports that
         ' no drive is locked.
@@ -272,7 +272,7 @@ Partial Public Class Form10
     ''' Closing this window ends the whole application through Application.Exit, after animateWin is
     ''' called with False.
     ''' </summary>
-    Private Sub Form10_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form10_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
 
         animateWin(Me, False)
@@ -284,7 +284,7 @@ Partial Public Class Form10
     ''' administrator check fills Form4.ComboBox2 or closes the form, and only then are both lists
     ''' loaded from their files.
     ''' </summary>
-    Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Label5 shows the same text that drives the trial check below.
         Label5.Text = main1.l2.Text
 
@@ -533,18 +533,18 @@ Partial Public Class Form10
         End If
     End Sub
 
-    Private Sub RegistrationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub RegistrationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RegistrationToolStripMenuItem.Click
         input1.Show()
         Me.Opacity = 0.5
 
     End Sub
 
-    Private Sub AboutUsToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub AboutUsToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles AboutUsToolStripMenuItem1.Click
         Form1.Show()
     End Sub
 
    
-    Private Sub AddUsersToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub AddUsersToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AddUsersToolStripMenuItem.Click
         Form5.Show()
         Me.Opacity = 0.5
 
@@ -553,20 +553,20 @@ Partial Public Class Form10
     ''' <summary>
     ''' Shuts down the same way as Form10_FormClosing.
     ''' </summary>
-    Private Sub ExitToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ExitToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         animateWin(Me, False)
         Application.Exit()
 
 
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem3.Click
         Form6.Show()
         Me.Opacity = 0.5
 
     End Sub
 
-    Private Sub HowItWorkToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub HowItWorkToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles HowItWorkToolStripMenuItem.Click
         Form18.Show()
     End Sub
 
@@ -595,7 +595,7 @@ Partial Public Class Form10
 
     End Sub
 
-    Private Sub AboutUsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub AboutUsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AboutUsToolStripMenuItem.Click
         Form16.Show()
         Me.Opacity = 0.5
 
@@ -604,7 +604,7 @@ Partial Public Class Form10
     ''' <summary>
     ''' Only shows a message box with the update address, and nothing is downloaded.
     ''' </summary>
-    Private Sub Update4In1LockerToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Update4In1LockerToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Update4In1LockerToolStripMenuItem.Click
         MsgBox("www.updates.example", MsgBoxStyle.Information, "Check for update")
     End Sub
 
