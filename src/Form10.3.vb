@@ -273,7 +273,9 @@ Partial Public Class Form10
     ''' called with False.
     ''' </summary>
     Private Sub Form10_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-
+        ' Mono's Application.Exit raises FormClosing again, without the guard against re-entry that
+        ' .NET has, so the close that Application.Exit makes itself goes no further.
+        If e.CloseReason = CloseReason.ApplicationExitCall Then Return
 
         animateWin(Me, False)
         Application.Exit()
