@@ -5,13 +5,13 @@ Partial Public Class Form10
     ''' Path of the text file that mirrors ListView1. Each handler that changes a row's status
     ''' rewrites the whole file, one '#'-separated line per row.
     ''' </summary>
-    Dim testfile As String = IO.Path.Combine(Application.StartupPath, "testfile.txt")
+    Friend testfile As String = IO.Path.Combine(Application.StartupPath, "testfile.txt")
     ''' <summary>
     ''' Path of the history file that mirrors ListView2. It is rewritten in full after each new
     ''' history row, because a StreamWriter opened with only a path overwrites the file and does not
     ''' append.
     ''' </summary>
-    Dim testfile1 As String = IO.Path.Combine(Application.StartupPath, "testfile1.txt")
+    Friend testfile1 As String = IO.Path.Combine(Application.StartupPath, "testfile1.txt")
 
     ''' <summary>
     ''' TextBox1 is used as the full folder path and TextBox2 as the new name given to ren. TextBox3

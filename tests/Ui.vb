@@ -1,5 +1,8 @@
 Imports System.Reflection
 
+' Mono's Windows Forms takes one UI thread at a time: the tests run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs a test's steps as the program's UI thread: a new thread each time, so each test gets the
 ''' program's default instances (My.Forms) afresh. A timer closes each modal dialog (message box,
@@ -52,15 +55,11 @@ Friend Module Ui
         Dim main = Program.Forms.Form10
         File.WriteAllLines(Path.Combine(folder, "testfile.txt"), list)
         File.WriteAllLines(Path.Combine(folder, "testfile1.txt"), history)
-        SetField(main, "testfile", Path.Combine(folder, "testfile.txt"))
-        SetField(main, "testfile1", Path.Combine(folder, "testfile1.txt"))
+        main.testfile = Path.Combine(folder, "testfile.txt")
+        main.testfile1 = Path.Combine(folder, "testfile1.txt")
         main.Show()
         Return main
     End Function
-
-    Sub SetField(ByVal target As Object, ByVal name As String, ByVal value As Object)
-        target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(target, value)
-    End Sub
 
     ''' <summary>Raises a protected On... event method of a control, as Windows would.</summary>
     Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
@@ -71,6 +70,15 @@ Friend Module Ui
     Sub CallHandler(ByVal target As Object, ByVal name As String)
         target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {target, EventArgs.Empty})
     End Sub
+
+    ''' <summary>Waits up to five seconds for a path that a stub makes.</summary>
+    Function Appears(ByVal path As String) As Boolean
+        For i As Integer = 1 To 50
+            If Directory.Exists(path) Then Return True
+            Threading.Thread.Sleep(100)
+        Next
+        Return False
+    End Function
 
     ''' <summary>A new empty folder for the test's files.</summary>
     Function NewFolder() As String
