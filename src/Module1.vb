@@ -28,4 +28,19 @@ Module Module1
         Next
     End Sub
 
+    ''' <summary>
+    ''' Copies source to target in blocks and shows in bar how much of the measured stream (the file
+    ''' being read) has been read.
+    ''' </summary>
+    Public Sub CopyWithProgress(ByVal source As IO.Stream, ByVal target As IO.Stream, ByVal measured As IO.Stream, ByVal bar As ProgressBar)
+        Dim buffer(4095) As Byte
+        Dim count As Integer = source.Read(buffer, 0, buffer.Length)
+        While count > 0
+            target.Write(buffer, 0, count)
+            bar.Value = CInt(measured.Position * 100 \ Math.Max(measured.Length, 1))
+            bar.Refresh()
+            count = source.Read(buffer, 0, buffer.Length)
+        End While
+    End Sub
+
 End Module
