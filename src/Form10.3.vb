@@ -160,7 +160,7 @@ Partial Public Class Form10
                 ListView2.BeginUpdate()
                 Dim item5 As ListViewItem = ListView2.Items.Add(Label2.Text)
                 item5.SubItems.Add("Drive")
-                item5.SubItems.Add(TextBox1.Text)
+                item5.SubItems.Add(ComboBox1.Text)
                 item5.SubItems.Add("Locked")
                 item5.SubItems.Add(Date.Today)
 
@@ -211,7 +211,7 @@ Partial Public Class Form10
             ListView2.BeginUpdate()
             Dim item6 As ListViewItem = ListView2.Items.Add(Label2.Text)
             item6.SubItems.Add("Drive")
-            item6.SubItems.Add(TextBox1.Text)
+            item6.SubItems.Add(ComboBox1.Text)
             item6.SubItems.Add("Unlocked")
             item6.SubItems.Add(Date.Today)
             ListView2.Update()
