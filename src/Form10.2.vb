@@ -45,7 +45,7 @@ Partial Public Class Form10
         ' C:\Data\Docs and TextBox2 = Docs, the folder becomes C:\Data\Docs plus the extension,
         ' which is exactly the path the attrib calls and the unlock handlers build. If TextBox2
         ' differs from the last part of TextBox1, those paths no longer match.
-        Shell("cmd /cren " & QuoteArg(TextBox1.Text) & " " & QuoteArg(TextBox2.Text & Extension), AppWinStyle.NormalFocus)
+        Shell("cmd /cren " & QuoteArg(TextBox1.Text) & " " & QuoteArg(TextBox2.Text & Extension), AppWinStyle.NormalFocus, True)
 
         ' attrib /S recurses into subfolders and /D applies the flags to folders too, so every
         ' item inside is marked system and hidden. The next call then marks the renamed folder
@@ -94,7 +94,7 @@ Partial Public Class Form10
     ''' Reverses the Advance lock: it clears system and hidden on the folder, then on its contents,
     ''' waits, renames the folder back to TextBox2 and logs history. It has no error handler, so
     ''' with no ListView1 row selected the SelectedItems(0) line throws after the rename has already
-    ''' run. It rewrites the history file but not the status file.
+    ''' run. It rewrites the status file, then the history file.
     ''' </summary>
     Private Sub UnlockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim Extension As String
@@ -112,6 +112,12 @@ Partial Public Class Form10
         MsgBox("Folder " & TextBox1.Text & " Unlocked", MsgBoxStyle.Information, "Unlocked")
 
         ListView1.SelectedItems(0).SubItems(3).Text = "Unlocked"
+        Dim objWriter2 As New System.IO.StreamWriter(testfile)
+        Dim item As ListViewItem
+        For Each item In ListView1.Items
+            objWriter2.WriteLine(item.Text & "#" & item.SubItems(1).Text & "#" & item.SubItems(2).Text & "#" & item.SubItems(3).Text & "#" & item.SubItems(4).Text & "#" & item.SubItems(4).Text)
+        Next
+        objWriter2.Close()
 
         Dim lvi As ListViewItem
         ListView2.BeginUpdate()
@@ -186,9 +192,13 @@ Partial Public Class Form10
         DirInfo.AddAccessRule(New System.Security.AccessControl.FileSystemAccessRule(System.Environment.UserName, _
                 System.Security.AccessControl.FileSystemRights.FullControl, System.Security.AccessControl.AccessControlType.Deny))
         System.IO.File.SetAccessControl(TextBox1.Text, DirInfo)
+        If Err.Number <> 0 Then
+            MsgBox("Folder " & TextBox1.Text & " could not be Locked", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End If
 
-        ' Because errors are skipped, this save, the status change and the messages also run when
-        ' the permission change above failed.
+        ' The row turns Locked before the status file is saved, so the saved file carries it.
+        ListView1.SelectedItems(0).SubItems(3).Text = "Locked"
         Dim objWriter2 As New System.IO.StreamWriter(testfile)
         Dim item As ListViewItem
         For Each item In ListView1.Items
@@ -196,7 +206,6 @@ Partial Public Class Form10
         Next
         objWriter2.Close()
         MsgBox("Folder " & TextBox1.Text & " Locked", MsgBoxStyle.Information, "Locked")
-        ListView1.SelectedItems(0).SubItems(3).Text = "Locked"
 
         ' The history row records "Access" as the method, which separates these entries from the
         ' rename-based "Advance" ones.
@@ -230,6 +239,10 @@ Partial Public Class Form10
         DirInfo.RemoveAccessRule(New System.Security.AccessControl.FileSystemAccessRule(System.Environment.UserName, _
        System.Security.AccessControl.FileSystemRights.FullControl, System.Security.AccessControl.AccessControlType.Deny))
         System.IO.File.SetAccessControl(TextBox1.Text, DirInfo)
+        If Err.Number <> 0 Then
+            MsgBox("Folder " & TextBox1.Text & " could not be Unlocked", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End If
 
         MsgBox(" Folder   " & TextBox1.Text & "    Unlocked ", MsgBoxStyle.Information, "Unlocled")
         ListView1.SelectedItems(0).SubItems(3).Text = "Unlocked"
@@ -272,6 +285,10 @@ Partial Public Class Form10
         DirInfo.RemoveAccessRule(New System.Security.AccessControl.FileSystemAccessRule(System.Environment.UserName, _
       System.Security.AccessControl.FileSystemRights.FullControl, System.Security.AccessControl.AccessControlType.Deny))
         System.IO.File.SetAccessControl(TextBox3.Text, DirInfo)
+        If Err.Number <> 0 Then
+            MsgBox("Folder " & TextBox3.Text & " could not be Unlocked", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End If
         MsgBox(" Folder   " & TextBox3.Text & "    Unlocked ", MsgBoxStyle.Information, "Unlocled")
         ListView1.SelectedItems(0).SubItems(3).Text = "Unlocked"
 
@@ -286,7 +303,7 @@ Partial Public Class Form10
         ListView2.BeginUpdate()
         lvi = ListView2.Items.Add(Me.Label2.Text)
         lvi.SubItems.Add("Access")
-        lvi.SubItems.Add(TextBox1.Text)
+        lvi.SubItems.Add(TextBox3.Text)
         lvi.SubItems.Add("Unlocked")
         lvi.SubItems.Add(Date.Today)
         ListView2.Update()
@@ -351,15 +368,15 @@ Partial Public Class Form10
 
     ''' <summary>
     ''' Opens form3 only when the selected row's column 0 reads EN\DN and column 3 reads Locked. Any
-    ''' other row gets an error message. VB's And evaluates both comparisons, and with no selection
-    ''' the indexing throws because there is no error handler.
+    ''' other row, or none, gets an error message, and this form its full opacity back.
     ''' </summary>
     Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Opacity = 0.5
-        If ListView1.SelectedItems(0).SubItems(0).Text = "EN\DN" And ListView1.SelectedItems(0).SubItems(3).Text = "Locked" Then
+        If ListView1.SelectedItems.Count > 0 AndAlso ListView1.SelectedItems(0).SubItems(0).Text = "EN\DN" AndAlso ListView1.SelectedItems(0).SubItems(3).Text = "Locked" Then
             form3.ShowDialog()
         Else
             MsgBox("Wrong option Selected to unlock the file", MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, "Error")
+            Me.Opacity = 1
         End If
 
     End Sub
@@ -382,7 +399,7 @@ Partial Public Class Form10
         Dim Extension As String
 
         Extension = ".{2559a1f2-21d7-11d4-bdaf-00c04f60b9f0}"
-        Shell("cmd /cren " & QuoteArg(TextBox1.Text) & " " & QuoteArg(TextBox2.Text & Extension), AppWinStyle.NormalFocus)
+        Shell("cmd /cren " & QuoteArg(TextBox1.Text) & " " & QuoteArg(TextBox2.Text & Extension), AppWinStyle.NormalFocus, True)
 
         Shell("cmd /cattrib +s +h " & QuoteArg(TextBox1.Text & ".{2559a1f2-21d7-11d4-bdaf-00c04f60b9f0}\*.*") & " /S /D", AppWinStyle.NormalFocus)
 
@@ -423,6 +440,10 @@ Partial Public Class Form10
     ''' before the status list, writing five fields per line.
     ''' </summary>
     Private Sub UnlockToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnlockToolStripMenuItem1.Click
+        If ListView1.SelectedItems.Count = 0 Then
+            MsgBox("Please select a folder to Unlock", MsgBoxStyle.Information, "Unlock")
+            Exit Sub
+        End If
         Dim Extension As String
         Extension = ".{2559a1f2-21d7-11d4-bdaf-00c04f60b9f0}"
         Shell("cmd /cattrib -s -h " & QuoteArg(TextBox1.Text & ".{2559a1f2-21d7-11d4-bdaf-00c04f60b9f0}") & " /S /D", AppWinStyle.NormalFocus)
@@ -433,7 +454,7 @@ Partial Public Class Form10
         Shell("cmd /cren " & QuoteArg(TextBox1.Text & Extension) & " " & QuoteArg(TextBox2.Text), AppWinStyle.NormalFocus)
 
         ' The status change precedes both file writes, so the saved status file reflects the
-        ' unlock. With no row selected, this line throws because there is no error handler.
+        ' unlock.
         ListView1.SelectedItems(0).SubItems(3).Text = "Unlocked"
         Dim lvi As ListViewItem
         ListView2.BeginUpdate()

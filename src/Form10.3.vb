@@ -19,7 +19,7 @@ Partial Public Class Form10
     ''' </summary>
     Private Sub LockToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LockToolStripMenuItem3.Click
         ' With On Error Resume Next, any statement that throws is skipped and execution carries on
-        ' at the next one, so the later steps still run after an earlier one fails.
+        ' at the next one; the check after SetAccessControl stops here when the rule was not set.
         On Error Resume Next
         Dim objSecurity As FileSystemSecurity = File.GetAccessControl(TextBox1.Text)
         ' A Deny entry for FullControl comes ahead of allow entries in the canonical ACL order, so
@@ -27,6 +27,10 @@ Partial Public Class Form10
         ' Environment.UserName, the user running this program.
         objSecurity.AddAccessRule(New FileSystemAccessRule(Environment.UserName, FileSystemRights.FullControl, AccessControlType.Deny))
         File.SetAccessControl(TextBox1.Text, objSecurity)
+        If Err.Number <> 0 Then
+            MsgBox("Folder " + TextBox1.Text + " could not be Locked", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End If
         ' A row must be selected in ListView1, and its column 3 holds the status that is written
         ' back to testfile below.
         ListView1.SelectedItems(0).SubItems(3).Text = "Locked"
@@ -73,6 +77,10 @@ Partial Public Class Form10
         ' and the Deny type must be the same as when the folder was locked.
         objSecurity.RemoveAccessRule(New FileSystemAccessRule(Environment.UserName, FileSystemRights.FullControl, AccessControlType.Deny))
         File.SetAccessControl(TextBox1.Text, objSecurity)
+        If Err.Number <> 0 Then
+            MsgBox("Folder " + TextBox1.Text + " could not be Unlocked", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End If
         MsgBox(" Folder   " + TextBox1.Text + "    Unlocked ", MsgBoxStyle.Information, "Unlocled")
         ListView1.SelectedItems(0).SubItems(3).Text = "Unlocked"
 
@@ -135,14 +143,14 @@ Partial Public Class Form10
 
     ''' <summary>
     ''' Hides the drive chosen in ComboBox1 through the NoViewOnDrive policy value, but refuses the
-    ''' drive that holds the system directory.
+    ''' drive that holds the system directory, and asks for a drive when no row is selected.
     ''' </summary>
     Private Sub LockToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LockToolStripMenuItem5.Click
         ' GetPathRoot gives the drive root, so C:\Windows\system32 gives C:\. That root is
         ' compared as plain text with ComboBox1.Text, so the combo entry must use the same root
         ' form that GetLogicalDrives returns.
         OsDrive = IO.Path.GetPathRoot(Environment.SystemDirectory)
-        If ComboBox1.Text.Length > 0 Then
+        If ComboBox1.Text.Length > 0 And ListView1.SelectedItems.Count > 0 Then
             If OsDrive <> ComboBox1.Text Then
                 ' SetValue below stores DriveDword as the whole NoViewOnDrive value and replaces
                 ' any earlier one, so only the drives held in this one value stay hidden.
@@ -191,7 +199,7 @@ Partial Public Class Form10
                 MessageBox.Show("You cannot Lock this drive because it contains your operating system", "Error")
             End If
         Else
-            ' Reached when ComboBox1 is empty.
+            ' Reached when ComboBox1 is empty or no row is selected.
             MessageBox.Show("Please select a drive to Lock")
         End If
 
@@ -202,10 +210,14 @@ Partial Public Class Form10
     ''' value comes back, not just the selected one.
     ''' </summary>
     Private Sub UnlockToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnlockToolStripMenuItem4.Click
+        If ListView1.SelectedItems.Count = 0 Then
+            MessageBox.Show("Please select a drive to Unlock")
+            Exit Sub
+        End If
         regkey = Registry.CurrentUser.OpenSubKey(Regpath, True)
-        ' Taken when the key holds at least one value. With none, the message below reports that
-        ' no drive is locked.
-        If regkey.ValueCount <> 0 Then
+        ' Taken when the key holds NoViewOnDrive. Without it, the message below reports that no
+        ' drive is locked.
+        If regkey.GetValue("NoViewOnDrive") IsNot Nothing Then
             regkey.DeleteValue("NoViewOnDrive")
             ListView1.SelectedItems(0).SubItems(3).Text = "Unlocked"
             ListView2.BeginUpdate()
@@ -425,11 +437,11 @@ Partial Public Class Form10
 
     ''' <summary>
     ''' Adds the folder picked in FolderBrowserDialog1 to ListView1 as an unlocked "Access " row and
-    ''' logs it. Nothing is locked at this step.
+    ''' logs it. Nothing is locked at this step, and nothing is added when the dialog is cancelled.
     ''' </summary>
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         On Error Resume Next
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         TextBox1.Text = FolderBrowserDialog1.SelectedPath
         ' GetFileName on a folder path gives its last segment, so C:\Users\Docs gives Docs.
         Dim FileName As String = System.IO.Path.GetFileName(FolderBrowserDialog1.SelectedPath)
@@ -477,13 +489,11 @@ Partial Public Class Form10
     End Sub
 
     ''' <summary>
-    ''' Works like ToolStripButton3_Click, but the row kind is Advance and only the log file is
-    ''' rewritten here. The new ListView1 row reaches testfile the next time another handler
-    ''' rewrites that file.
+    ''' Works like ToolStripButton3_Click, but the row kind is Advance.
     ''' </summary>
     Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
         On Error Resume Next
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         TextBox1.Text = FolderBrowserDialog1.SelectedPath
         Dim FileName As String = System.IO.Path.GetFileName(FolderBrowserDialog1.SelectedPath)
         TextBox2.Text = FileName
@@ -500,6 +510,13 @@ Partial Public Class Form10
 
         ListView1.Update()
         ListView1.EndUpdate()
+
+        Dim writeaccess As New System.IO.StreamWriter(testfile)
+        Dim item3 As ListViewItem
+        For Each item3 In ListView1.Items
+            writeaccess.WriteLine(item3.Text & "#" & item3.SubItems(1).Text & "#" & item3.SubItems(2).Text & "#" & item3.SubItems(3).Text & "#" & item3.SubItems(4).Text & "#" & item3.SubItems(4).Text)
+        Next
+        writeaccess.Close()
 
         ListView2.BeginUpdate()
 

@@ -52,15 +52,15 @@ Partial Public Class Form10
 #Region "Miscellaneous Functions"
 
     ''' <summary>
-    ''' Returns the bit value for a drive root string, using the Loc field to hold it: B maps to 2
-    ''' and each later letter doubles the previous value, so Z gives 33554432, while A gives 0.
+    ''' Returns the bit value for a drive root string, using the Loc field to hold it: A maps to 1
+    ''' and each later letter doubles the previous value, so Z gives 33554432.
     ''' </summary>
     Function Driv(ByVal Drive1 As String) As Integer
 
         ' Matches only the exact root form with a trailing backslash, such as "E:\", which yields
         ' 16; "E:" or a full folder path matches no branch.
         If Drive1 = "A:\" Then
-            Loc = 0
+            Loc = 1
         ElseIf Drive1 = "B:\" Then
             Loc = 2
         ElseIf Drive1 = "C:\" Then
@@ -158,9 +158,8 @@ Partial Public Class Form10
         ' From here on, a failing statement is skipped and the next one runs, so a write error
         ' leaves the new rows in the lists without stopping the handler.
         On Error Resume Next
-        ' The dialog result is not checked, so a row is added whichever button closes the dialog,
-        ' using the SelectedPath value the dialog holds at that point.
-        FolderBrowserDialog1.ShowDialog()
+        ' A row is added only when the dialog closes with OK, using the SelectedPath it holds.
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         TextBox1.Text = FolderBrowserDialog1.SelectedPath
 
         ' Takes the last path segment, so "C:\Data\Photos" gives "Photos", while a drive root such

@@ -39,6 +39,8 @@ Public Class EncryptionAndReportsTests
                 Assert.Equal(1.0, main.Opacity)
                 Assert.NotEqual(bytes, IO.File.ReadAllBytes(file & ".encrypt").Skip(48).Take(bytes.Length).ToArray())
                 IO.File.Delete(file)
+                CallHandler(main, "ToolStripMenuItem16_Click")
+                Assert.Equal(1.0, main.Opacity)
                 ClickRow(main, 0)
                 CallHandler(main, "UnlockToolStripMenuItem3_Click")
                 Decrypt(file, "secret")
@@ -46,7 +48,7 @@ Public Class EncryptionAndReportsTests
                 Assert.Equal(1.0, main.Opacity)
             End Sub)
         Assert.Equal(bytes, IO.File.ReadAllBytes(file))
-        Assert.Equal({"Encryption: File " & file & " Encrypted", "Decryption: File " & file & " Decrypted"}, shown)
+        Assert.Equal({"Encryption: File " & file & " Encrypted", "Error: Wrong option Selected to unlock the file", "Decryption: File " & file & " Decrypted"}, shown)
     End Sub
 
     <Fact>

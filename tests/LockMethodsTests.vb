@@ -18,7 +18,7 @@ Public Class LockMethodsTests
                 CallHandler(main, "ToolStripButton9_Click")
                 Assert.Equal({"Advance#" & Path.Combine(folder, "Docs") & "#Docs#Unlocked#" & Today}, Rows(main.ListView1))
             End Sub)
-        Assert.Empty(File.ReadAllLines(Path.Combine(folder, "testfile.txt")))
+        Assert.Equal({"Advance#" & Path.Combine(folder, "Docs") & "#Docs#Unlocked#" & Today & "#" & Today}, File.ReadAllLines(Path.Combine(folder, "testfile.txt")))
         Assert.Equal({"Admin#Advance#" & Path.Combine(folder, "Docs") & "#Unlocked#" & Today & "#" & Today}, File.ReadAllLines(Path.Combine(folder, "testfile1.txt")))
     End Sub
 
@@ -29,6 +29,7 @@ Public Class LockMethodsTests
         Dim shown = Run(
             Sub()
                 Dim main = OpenMain(folder, {"Advance#" & docs & "#My Docs#Unlocked#d#d"}, {})
+                CallHandler(main, "UnlockToolStripMenuItem1_Click")
                 ClickRow(main, 0)
                 CallHandler(main, "LockToolStripMenuItem2_Click")
                 Assert.True(Appears(docs & Clsid))
@@ -41,8 +42,13 @@ Public Class LockMethodsTests
                 Assert.Equal({"Advance#" & docs & "#My Docs#Unlocked#d"}, File.ReadAllLines(Path.Combine(folder, "testfile.txt")))
                 Assert.Contains("Admin#Advance#" & docs & "#Unlocked#" & Today, File.ReadAllLines(Path.Combine(folder, "testfile1.txt")))
                 Assert.Equal(2, main.ListView2.Items.Count)
+                CallHandler(main, "LockToolStripMenuItem2_Click")
+                CallHandler(main, "UnlockToolStripMenuItem_Click")
+                Assert.True(Appears(docs))
+                Assert.Equal({"Advance#" & docs & "#My Docs#Unlocked#d#d"}, File.ReadAllLines(Path.Combine(folder, "testfile.txt")))
             End Sub)
-        Assert.Equal({"Locked: Folder " & docs & " Locked", "Unlocked: Folder " & docs & " Unlocked"}, shown)
+        Assert.Equal({"Unlock: Please select a folder to Unlock", "Locked: Folder " & docs & " Locked", "Unlocked: Folder " & docs & " Unlocked",
+                      "Locked: Folder " & docs & " Locked", "Unlocked: Folder " & docs & " Unlocked"}, shown)
     End Sub
 
     <Fact>
@@ -72,23 +78,27 @@ Public Class LockMethodsTests
             Sub()
                 Dim main = OpenMain(folder, {"Advance#/data/Docs#Docs#Unlocked#d#d", "Drive#E:\#Backup#Locked#d#d"}, {})
                 Registry.CurrentUser.OpenSubKey(Regpath, True).SetValue("NoViewOnDrive", 16, RegistryValueKind.DWord)
+                CallHandler(main, "UnlockToolStripMenuItem4_Click")
+                Assert.Equal(16, Registry.CurrentUser.OpenSubKey(Regpath).GetValue("NoViewOnDrive"))
                 ClickRow(main, 0)
                 ClickRow(main, 1)
                 CallHandler(main, "UnlockToolStripMenuItem4_Click")
                 Assert.Null(Registry.CurrentUser.OpenSubKey(Regpath).GetValue("NoViewOnDrive"))
                 Assert.Equal({"Advance#/data/Docs#Docs#Unlocked#d#d", "Drive#E:\#Backup#Unlocked#d#d"}, File.ReadAllLines(Path.Combine(folder, "testfile.txt")))
                 Assert.Equal({"Admin#Drive#E:\#Unlocked#" & Today & "#" & Today}, File.ReadAllLines(Path.Combine(folder, "testfile1.txt")))
+                Registry.CurrentUser.OpenSubKey(Regpath, True).SetValue("NoDrives", 0, RegistryValueKind.DWord)
                 CallHandler(main, "UnlockToolStripMenuItem4_Click")
+                Registry.CurrentUser.OpenSubKey(Regpath, True).DeleteValue("NoDrives")
                 Assert.Equal(1, main.ListView2.Items.Count)
             End Sub)
-        Assert.Equal({": Drive UnLocked was successful", ": There is No Locked Drive"}, shown)
+        Assert.Equal({": Please select a drive to Unlock", ": Drive UnLocked was successful", ": There is No Locked Drive"}, shown)
     End Sub
 
     <Fact>
     Public Sub DrivBitValuesFollowTheDriveLetter()
         Run(Sub()
                 Dim main As New Form10()
-                Assert.Equal(0, main.Driv("A:\"))
+                Assert.Equal(1, main.Driv("A:\"))
                 Assert.Equal(16, main.Driv("E:\"))
                 Assert.Equal(16, main.Driv("E:"))
                 Assert.Equal(33554432, main.Driv("Z:\"))

@@ -55,30 +55,38 @@ Public Class MainWindowTests
                 main.ToolStripButton3.PerformClick()
                 Assert.Equal({"Access #" & docs & "#Docs#Unlocked#" & Today}, Rows(main.ListView1))
                 Assert.Equal({"Admin#Access#" & docs & "#Unlocked#" & Today}, Rows(main.ListView2))
+                DialogAnswer = DialogResult.Cancel
+                main.ToolStripButton3.PerformClick()
+                CallHandler(main, "ToolStripButton3_Click_1")
+                Assert.Equal(1, main.ListView1.Items.Count)
+                Assert.Equal(1, main.ListView2.Items.Count)
             End Sub)
         Assert.Equal({"Access #" & docs & "#Docs#Unlocked#" & Today & "#" & Today}, File.ReadAllLines(Path.Combine(folder, "testfile.txt")))
         Assert.Equal({"Admin#Access#" & docs & "#Unlocked#" & Today & "#" & Today}, File.ReadAllLines(Path.Combine(folder, "testfile1.txt")))
     End Sub
 
+    ''' <summary>
+    ''' The deny rule can't be set on a folder that is gone (nor, under Mono, on any folder: it
+    ''' reads no access list), so the row, both files and the history stay as they were.
+    ''' </summary>
     <Fact>
-    Public Sub AccessLockThenUnlockFromTheRowMenu()
+    Public Sub AccessLockAndUnlockFromTheRowMenuSayWhenTheRuleCannotBeSet()
         Dim folder = NewFolder()
-        Dim docs = Directory.CreateDirectory(Path.Combine(folder, "Docs")).FullName
+        Dim docs = Path.Combine(folder, "Docs")
         Dim shown = Run(
             Sub()
-                Dim main = OpenMain(folder, {"Access #" & docs & "#Docs#Unlocked#d#d"}, {})
+                Dim main = OpenMain(folder, {"Access #" & docs & "#Docs#Unlocked#d#d"}, {"Admin#Access#" & docs & "#Unlocked#d#d"})
                 ClickRow(main, 0)
                 main.LockToolStripMenuItem3.PerformClick()
-                Assert.Equal({"Access #" & docs & "#Docs#Locked#d"}, Rows(main.ListView1))
-                Assert.Equal({"Access #" & docs & "#Docs#Locked#d#d"}, File.ReadAllLines(Path.Combine(folder, "testfile.txt")))
-                Assert.Equal({"Admin#Access#" & docs & "#Locked#" & Today & "#" & Today}, File.ReadAllLines(Path.Combine(folder, "testfile1.txt")))
-                main.UnlockToolStripMenuItem2.PerformClick()
+                CallHandler(main, "ToolStripMenuItem5_Click")
                 Assert.Equal({"Access #" & docs & "#Docs#Unlocked#d"}, Rows(main.ListView1))
-                Assert.Equal({"Access #" & docs & "#Docs#Unlocked#d#d"}, File.ReadAllLines(Path.Combine(folder, "testfile.txt")))
-                Assert.Contains("Admin#Access#" & docs & "#Unlocked#" & Today & "#" & Today, File.ReadAllLines(Path.Combine(folder, "testfile1.txt")))
-                Assert.Equal(2, main.ListView2.Items.Count)
+                main.UnlockToolStripMenuItem2.PerformClick()
+                Assert.Equal(1, main.ListView2.Items.Count)
             End Sub)
-        Assert.Equal({"Locked: Folder " & docs & " Locked", "Unlocled:  Folder   " & docs & "    Unlocked "}, shown)
+        Assert.Equal({"Access #" & docs & "#Docs#Unlocked#d#d"}, File.ReadAllLines(Path.Combine(folder, "testfile.txt")))
+        Assert.Equal({"Admin#Access#" & docs & "#Unlocked#d#d"}, File.ReadAllLines(Path.Combine(folder, "testfile1.txt")))
+        Assert.Equal({"Error: Folder " & docs & " could not be Locked", "Error: Folder " & docs & " could not be Locked",
+                      "Error: Folder " & docs & " could not be Unlocked"}, shown)
     End Sub
 
     <Fact>

@@ -10,9 +10,13 @@ Imports System.Reflection
 ''' </summary>
 Friend Module Ui
 
+    ''' <summary>The button that the timer presses in a dialog that is not a message box.</summary>
+    Friend DialogAnswer As DialogResult
+
     ''' <summary>Runs the steps and returns the dialogs they showed, as "caption: text".</summary>
     Function Run(ByVal steps As Action) As List(Of String)
         Dim shown As New List(Of String)
+        DialogAnswer = DialogResult.OK
         Dim failure As Exception = Nothing
         Dim worker As New Threading.Thread(
             Sub()
@@ -40,8 +44,12 @@ Friend Module Ui
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal Then
                 Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                shown.Add(f.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(f))))
-                f.Close()
+                If text Is Nothing Then
+                    f.DialogResult = DialogAnswer
+                Else
+                    shown.Add(f.Text & ": " & CStr(text.GetValue(f)))
+                    f.Close()
+                End If
             End If
         Next
     End Sub
