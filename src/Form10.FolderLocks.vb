@@ -188,10 +188,10 @@ Partial Public Class Form10
 
         ' The security descriptor is read here, changed in memory, and takes effect only when
         ' SetAccessControl writes it back.
-        Dim DirInfo As System.Security.AccessControl.FileSystemSecurity = System.IO.File.GetAccessControl(TextBox1.Text)
-        DirInfo.AddAccessRule(New System.Security.AccessControl.FileSystemAccessRule(System.Environment.UserName, _
+        Dim objSecurity As System.Security.AccessControl.FileSystemSecurity = System.IO.File.GetAccessControl(TextBox1.Text)
+        objSecurity.AddAccessRule(New System.Security.AccessControl.FileSystemAccessRule(System.Environment.UserName, _
                 System.Security.AccessControl.FileSystemRights.FullControl, System.Security.AccessControl.AccessControlType.Deny))
-        System.IO.File.SetAccessControl(TextBox1.Text, DirInfo)
+        System.IO.File.SetAccessControl(TextBox1.Text, objSecurity)
         If Err.Number <> 0 Then
             MsgBox("Folder " & TextBox1.Text & " could not be Locked", MsgBoxStyle.Critical, "Error")
             Exit Sub
@@ -235,10 +235,10 @@ Partial Public Class Form10
     Private Sub ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         On Error Resume Next
 
-        Dim DirInfo As System.Security.AccessControl.FileSystemSecurity = System.IO.File.GetAccessControl(TextBox1.Text)
-        DirInfo.RemoveAccessRule(New System.Security.AccessControl.FileSystemAccessRule(System.Environment.UserName, _
+        Dim objSecurity As System.Security.AccessControl.FileSystemSecurity = System.IO.File.GetAccessControl(TextBox1.Text)
+        objSecurity.RemoveAccessRule(New System.Security.AccessControl.FileSystemAccessRule(System.Environment.UserName, _
        System.Security.AccessControl.FileSystemRights.FullControl, System.Security.AccessControl.AccessControlType.Deny))
-        System.IO.File.SetAccessControl(TextBox1.Text, DirInfo)
+        System.IO.File.SetAccessControl(TextBox1.Text, objSecurity)
         If Err.Number <> 0 Then
             MsgBox("Folder " & TextBox1.Text & " could not be Unlocked", MsgBoxStyle.Critical, "Error")
             Exit Sub
@@ -281,10 +281,10 @@ Partial Public Class Form10
     Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         On Error Resume Next
 
-        Dim DirInfo As System.Security.AccessControl.FileSystemSecurity = System.IO.File.GetAccessControl(TextBox3.Text)
-        DirInfo.RemoveAccessRule(New System.Security.AccessControl.FileSystemAccessRule(System.Environment.UserName, _
+        Dim objSecurity As System.Security.AccessControl.FileSystemSecurity = System.IO.File.GetAccessControl(TextBox3.Text)
+        objSecurity.RemoveAccessRule(New System.Security.AccessControl.FileSystemAccessRule(System.Environment.UserName, _
       System.Security.AccessControl.FileSystemRights.FullControl, System.Security.AccessControl.AccessControlType.Deny))
-        System.IO.File.SetAccessControl(TextBox3.Text, DirInfo)
+        System.IO.File.SetAccessControl(TextBox3.Text, objSecurity)
         If Err.Number <> 0 Then
             MsgBox("Folder " & TextBox3.Text & " could not be Unlocked", MsgBoxStyle.Critical, "Error")
             Exit Sub
